@@ -6,7 +6,8 @@ Public Class fMainTests
 
     ' Shows fMain, converts, and answers every modal window the click opens with the next of the
     ' answers, from a timer that keeps firing inside the modal loops; a window beyond them is closed.
-    ' Each answered window is written to answered as its caption, with the message of a message box.
+    ' Each answered window is written to answered as its caption, with the message of a message box
+    ' (Mono keeps it in msgbox_text).
     Private Function Convert(ByVal input As String, ByVal unit As Integer, ByVal cryst As Integer,
                              ByVal ParamArray answers() As Action(Of Form)) As fMain
         Dim f As New fMain
@@ -30,7 +31,7 @@ Public Class fMainTests
                 waited = 0
                 Dim message = w.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 answered.Add(w.Text & If(message Is Nothing, "", ": " & message.GetValue(w)))
-                Dim answer As Action(Of Form) = If(answered.Count <= answers.Length, answers(answered.Count - 1), Sub(x) x.Close())
+                Dim answer As Action(Of Form) = If(answered.Count <= answers.Length, answers(answered.Count - 1), Dismiss)
                 w.BeginInvoke(answer, w)
             End Sub
         timer.Start()
