@@ -18,6 +18,9 @@ Public Class fMain
         If tbInput.Text = "" Then
             MsgBox("You must enter the value !!!", , "Error")
             Exit Sub
+        ElseIf Not IsNumeric(tbInput.Text) Then
+            MsgBox("Input value must be a number !!!", , "Error")
+            Exit Sub
         Else
             ui = tbInput.Text
         End If

@@ -85,6 +85,7 @@ Public Class fMainTests
     <Theory>
     <InlineData("", "You must enter the value !!!")>
     <InlineData("0", "Input value must be positive !!!")>
+    <InlineData("abc", "Input value must be a number !!!")>
     Public Sub BadInputIsRefusedWithoutResult(ByVal input As String, ByVal message As String)
         Dim f = Convert(input, 0, 0, Dismiss)
         Assert.Equal({"Error: " & message}, answered)
@@ -100,10 +101,11 @@ Public Class fMainTests
     End Sub
 
     <Fact>
-    Public Sub UserDefinedSpacingIsAskedAgainUntilPositive()
-        Dim f = Convert("12.7185", 0, 3, Spacing(""), Dismiss, Spacing("0"), Dismiss, Spacing("2"))
+    Public Sub UserDefinedSpacingIsAskedAgainUntilPositiveNumber()
+        Dim f = Convert("12.7185", 0, 3, Spacing(""), Dismiss, Spacing("0"), Dismiss, Spacing("abc"), Dismiss, Spacing("2"))
         Assert.Equal({"Crystal D", "Error: You must enter the value !!!", "Crystal D",
-                      "Error: Input value must be positive !!!", "Crystal D"}, answered)
+                      "Error: Input value must be positive !!!", "Crystal D",
+                      "Error: Input value must be a number !!!", "Crystal D"}, answered)
         AssertResults(f, 12.7185, 14078.91, 0.88064)
     End Sub
 
