@@ -97,8 +97,8 @@ Public Class fMain
         Dim v As Double
         Dim w As Double
 
-        'v = energy (eV) * DC / planck constant () -> unit in 1/s or Hz
-        v = energy * DC / PC
+        'v = energy (eV) * EC / planck constant () -> unit in 1/s or Hz
+        v = energy * EC / PC
         w = LV / v          'unit in m
         cEtoW = w / 1.0E-10     'unit in Angstrom
 
@@ -107,7 +107,7 @@ Public Class fMain
     Function cWtoE(ByVal wave As Double) As Double
 
         ' Inverse of cEtoW. With these constants, 1 Angstrom gives about 12398.42 eV.
-        cWtoE = PC * LV / wave / 1.0E-10 / DC
+        cWtoE = PC * LV / wave / 1.0E-10 / EC
 
     End Function
 
